@@ -75,9 +75,9 @@ label:
         ' Re-seeds from the system timer on every pass, retries included.
         Randomize()
         Dim x As String
-        ' Rnd() is at least 0 and below 1, so this is a whole number from 0 upward. For example,
-        ' Rnd() = 0.5 gives Int(26.5) = 26, and LOLCAT__26_ is shown.
-        x = Int(Rnd() * 53)
+        ' Rnd() is at least 0 and below 1, so this is a whole number from 0 to 53. For example,
+        ' Rnd() = 0.5 gives Int(27) = 27, and LOLCAT__27_ is shown.
+        x = Int(Rnd() * 54)
         Select Case x
             Case 1
                 PictureBox1.Image = My.Resources.LOLCAT__1_
