@@ -55,7 +55,10 @@ Public Class Form1Tests
             job(form)
         Finally
             form.Invoke(New MethodInvoker(Sub() form.MenuItem4.PerformClick()))
-            Assert.True(main.Join(10000), "Main did not return after Menu > Quit")
+            Dim ended = main.Join(10000)
+            ' Where Quit fails, closing the window ends Main, so that the next test starts afresh.
+            If Not ended Then form.Invoke(New MethodInvoker(AddressOf form.Close))
+            Assert.True(ended, "Main did not return after Menu > Quit")
         End Try
     End Sub
 
