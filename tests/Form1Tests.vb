@@ -14,7 +14,7 @@ Public Class Form1Tests
     Public Sub AboutOpensAMessageBox()
         Run(Sub(form)
                 Dim click = form.BeginInvoke(New MethodInvoker(Sub() form.MenuItem3.PerformClick()))
-                WaitUntil(Function() Application.OpenForms.Count > 1 AndAlso Application.OpenForms(1).Visible)
+                WaitUntil(Function() Shown(1))
                 Dim box = Application.OpenForms(1)
                 box.Invoke(New MethodInvoker(AddressOf box.Close))
                 form.EndInvoke(click)
@@ -49,7 +49,7 @@ Public Class Form1Tests
         Dim main As New Thread(AddressOf Form1.Main) With {.IsBackground = True}
         main.SetApartmentState(ApartmentState.STA)
         main.Start()
-        WaitUntil(Function() Application.OpenForms.Count > 0 AndAlso Application.OpenForms(0).Visible)
+        WaitUntil(Function() Shown(0))
         Dim form = DirectCast(Application.OpenForms(0), Form1)
         Try
             job(form)
@@ -61,6 +61,13 @@ Public Class Form1Tests
             Assert.True(ended, "Main did not return after Menu > Quit")
         End Try
     End Sub
+
+    ' Visible is set before a window's handle is made, and until then Invoke runs on the caller's
+    ' thread, beside the window's own: so a window counts as shown once Invoke has to go to it.
+    Private Shared Function Shown(ByVal index As Integer) As Boolean
+        Return Application.OpenForms.Count > index AndAlso Application.OpenForms(index).Visible AndAlso
+            Application.OpenForms(index).InvokeRequired
+    End Function
 
     Private Shared Sub WaitUntil(ByVal done As Func(Of Boolean))
         Dim deadline = Date.Now.AddSeconds(20)
