@@ -78,6 +78,8 @@ label:
         ' Rnd() is at least 0 and below 1, so this is a whole number from 0 to 53. For example,
         ' Rnd() = 0.5 gives Int(27) = 27, and LOLCAT__27_ is shown.
         x = Int(Rnd() * 54)
+        ' The picture being replaced, disposed once the new one is shown.
+        Dim previous As System.Drawing.Image = PictureBox1.Image
         Select Case x
             Case 1
                 PictureBox1.Image = My.Resources.LOLCAT__1_
@@ -189,6 +191,7 @@ label:
             Case Else
                 GoTo label
         End Select
+        previous.Dispose()
 
     End Sub
 End Class

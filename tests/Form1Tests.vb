@@ -34,9 +34,7 @@ Public Class Form1Tests
         Run(Sub(form) form.Invoke(New MethodInvoker(
             Sub()
                 For click = 1 To 3000
-                    Dim before = form.PictureBox1.Image
                     form.MenuItem1.PerformClick()
-                    before.Dispose()
                     ' A picture that is no cat, the splash among them, is not in cats and fails here.
                     shown.Add(cats(Colour(form.PictureBox1.Image)))
                 Next
