@@ -71,7 +71,7 @@ Public Class Form1
     ''' </summary>
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
 ' Target of the GoTo in Case Else. Each retry re-seeds and draws again.
-label:
+Draw:
         ' Re-seeds from the system timer on every pass, retries included.
         Randomize()
         Dim x As String
@@ -187,9 +187,9 @@ label:
                 PictureBox1.Image = My.Resources.LOLCAT__52_
             Case 53
                 PictureBox1.Image = My.Resources.LOLCAT__53_
-            ' Any value without its own Case, such as 0, jumps back to label for a new draw.
+            ' Any value without its own Case, such as 0, jumps back to Draw for a new number.
             Case Else
-                GoTo label
+                GoTo Draw
         End Select
         previous.Dispose()
 
